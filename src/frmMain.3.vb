@@ -4,6 +4,11 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "Variables"
+    ''' <summary>
+    ''' Open_Archive writes a package's images here; their paths become the previews' Tags.
+    ''' Path.Combine keeps the path free of "\", which Image.FromFile does not map under Mono.
+    ''' </summary>
+    Private openFolder As String = Path.Combine(Path.GetTempPath, "zensalix_open")
 #End Region
 
 #Region "Controls"
@@ -99,6 +104,110 @@ Partial Public Class frmMain
         btnBuild.Enabled = True
         btnReset.Enabled = True
         Return
+    End Sub
+
+    ''' <summary>
+    ''' Opens the Package at filePath and loads each part back into the form, the reverse of Create_Archive
+    ''' </summary>
+    ''' <param name="filePath">The full path to the package</param>
+    ''' <remarks></remarks>
+    Private Sub Open_Archive(ByVal filePath As String)
+        On Error Resume Next
+        ' The opened package stays the build path, so a Build writes it again in the same place.
+        Reset_all()
+        saveFilePath = filePath
+        ' The images are kept outside tmpFolder, which a Build empties after copying from the Tags.
+        ' MkDir raises an error if the folder already exists, and Resume Next carries on.
+        MkDir(openFolder)
+        Dim zPack As System.IO.Packaging.Package = System.IO.Packaging.Package.Open(filePath, FileMode.Open, FileAccess.Read)
+        Load_Image(zPack, "/menubar_h.png", menubar_h)
+        Load_Image(zPack, "/toolbar_h.png", toolbar_h)
+        Load_Image(zPack, "/switchbar_h.png", switchbar_h)
+        Load_Image(zPack, "/statusbar_h.png", statusbar_h)
+        Load_Image(zPack, "/menubar_v.png", menubar_v)
+        Load_Image(zPack, "/toolbar_v.png", toolbar_v)
+        Load_Image(zPack, "/switchbar_v.png", switchbar_v)
+        Load_Image(zPack, "/statusbar_v.png", statusbar_v)
+        Load_Color(zPack, "/toolbar.argb", txtCol1, pnlCol1)
+        Load_Color(zPack, "/LogTextBackground.argb", txtColor1, pnlColor1)
+        Load_Color(zPack, "/SendTextBackground.argb", txtColor2, pnlColor2)
+        Load_Color(zPack, "/OnlineListBackground.argb", txtColor3, pnlColor3)
+        Load_Color(zPack, "/LogTextForeground.argb", txtColor4, pnlColor4)
+        Load_Color(zPack, "/SendTextForeground.argb", txtColor5, pnlColor5)
+        Load_Color(zPack, "/OnlineListForeground.argb", txtColor6, pnlColor6)
+        Load_Color(zPack, "/BackgroundColor.argb", txtColor7, pnlColor7)
+        Load_Color(zPack, "/ToolBarButtonBorder.argb", txtCol5, pnlCol5)
+        Load_Color(zPack, "/ToolBarButtonFill.argb", txtCol6, pnlCol6)
+        Load_Color(zPack, "/ToolBarButtonFillSelected.argb", txtCol7, pnlCol7)
+        Load_Color(zPack, "/ToolBarButtonFillPressed.argb", txtCol8, pnlCol8)
+        Load_Color(zPack, "/ToolBarButtonFillSelectedChecked.argb", txtCol9, pnlCol9)
+        Load_Color(zPack, "/FlashingBackground.argb", txtColor8, pnlColor8)
+        Load_Color(zPack, "/FlashingForeground.argb", txtColor9, pnlColor9)
+        Load_Color(zPack, "/MenuTextColor.argb", txtCol10, pnlCol10)
+        txtWrite.Text = Read_Part(zPack, "/signature.txt")
+        Dim version As String = Read_Part(zPack, "/Layout.version")
+        zPack.Close()
+
+        ' A missing Layout.version reads as "" and counts as incorrect too.
+        incorrect_layout_version = 0
+        If version <> CStr(LayoutVersion) Then
+            incorrect_layout_version = 1
+            MsgBox("Layout Package version """ + version + """ is not this tool's version """ + CStr(LayoutVersion) + """!", MsgBoxStyle.Exclamation, "Incorrect Layout Version!")
+        End If
+        Build_Ready()
+    End Sub
+
+    ''' <summary>
+    ''' Reads a part of the package as a string
+    ''' </summary>
+    ''' <param name="zPack">The open package</param>
+    ''' <param name="uri">The part's uri, such as "/signature.txt"</param>
+    ''' <returns>The part's text, or "" when the part cannot be read</returns>
+    ''' <remarks></remarks>
+    Private Function Read_Part(ByVal zPack As System.IO.Packaging.Package, ByVal uri As String) As String
+        Read_Part = ""
+        Try
+            Dim SR As New StreamReader(zPack.GetPart(New System.Uri(uri, UriKind.Relative)).GetStream())
+            Read_Part = SR.ReadToEnd()
+            SR.Close()
+        Catch ex As Exception
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Writes an image part to openFolder and shows it in its preview, as the open-dialog handlers do
+    ''' </summary>
+    ''' <param name="zPack">The open package</param>
+    ''' <param name="uri">The part's uri, such as "/menubar_h.png"</param>
+    ''' <param name="preview">The preview box that shows the image</param>
+    ''' <remarks></remarks>
+    Private Sub Load_Image(ByVal zPack As System.IO.Packaging.Package, ByVal uri As String, ByVal preview As PictureBox)
+        Try
+            Dim imgPath As String = Path.Combine(openFolder, Path.GetFileName(uri))
+            Dim partStream As Stream = zPack.GetPart(New System.Uri(uri, UriKind.Relative)).GetStream()
+            Dim FS As New FileStream(imgPath, FileMode.Create)
+            partStream.CopyTo(FS)
+            FS.Close()
+            preview.BackgroundImage = Image.FromFile(imgPath)
+            ' The Tag is set last, so a part that cannot be read leaves the bar unchosen.
+            preview.Tag = imgPath
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts a colour part's signed ARGB text into its text box and the colour into its panel
+    ''' </summary>
+    ''' <param name="zPack">The open package</param>
+    ''' <param name="uri">The part's uri, such as "/toolbar.argb"</param>
+    ''' <param name="txtBox">The text box that holds the ARGB value</param>
+    ''' <param name="pnl">The panel that shows the colour</param>
+    ''' <remarks></remarks>
+    Private Sub Load_Color(ByVal zPack As System.IO.Packaging.Package, ByVal uri As String, ByVal txtBox As TextBox, ByVal pnl As Panel)
+        On Error Resume Next
+        txtBox.Text = Read_Part(zPack, uri)
+        ' An empty or unreadable value raises an error here and leaves the panel unchosen.
+        pnl.BackColor = Color.FromArgb(CInt(txtBox.Text))
     End Sub
 
     ''' <summary>
