@@ -195,6 +195,7 @@ Partial Public Class frmMain
             txtCol6.Text.Length > 0 And _
             txtCol7.Text.Length > 0 And _
             txtCol8.Text.Length > 0 And _
+            txtCol9.Text.Length > 0 And _
             txtWrite.Text.Length > 0 And _
             txtColor1.Text.Length > 0 And _
             txtColor2.Text.Length > 0 And _
@@ -261,6 +262,16 @@ Partial Public Class frmMain
         switchbar_v.BackgroundImage = Nothing
         statusbar_h.BackgroundImage = Nothing
         statusbar_v.BackgroundImage = Nothing
+
+        ' Build_Ready and Create_Archive read the Tags, so they are cleared with the images.
+        menubar_h.Tag = Nothing
+        menubar_v.Tag = Nothing
+        toolbar_h.Tag = Nothing
+        toolbar_v.Tag = Nothing
+        switchbar_h.Tag = Nothing
+        switchbar_v.Tag = Nothing
+        statusbar_h.Tag = Nothing
+        statusbar_v.Tag = Nothing
 
         txtCol1.Text = ""
         txtCol5.Text = ""
