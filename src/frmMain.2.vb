@@ -26,8 +26,8 @@ Partial Public Class frmMain
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             menubar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             ' The Tag holds the chosen path. Build_Ready treats a non-empty Tag as "picture
-            ' chosen".
-            menubar_h.Tag = openFile_dlg.FileName
+            ' chosen", so a file that does not load as an image leaves the Tag as it was.
+            If Err.Number = 0 Then menubar_h.Tag = openFile_dlg.FileName
         End If
 
         ' This runs even when the dialog is cancelled, so the Build button always reflects the
@@ -43,7 +43,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             toolbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            toolbar_h.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then toolbar_h.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -57,7 +57,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             switchbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            switchbar_h.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then switchbar_h.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -71,7 +71,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             statusbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            statusbar_h.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then statusbar_h.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -87,7 +87,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             menubar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            menubar_v.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then menubar_v.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -101,7 +101,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             toolbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            toolbar_v.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then toolbar_v.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -115,7 +115,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             switchbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            switchbar_v.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then switchbar_v.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()
@@ -129,7 +129,7 @@ Partial Public Class frmMain
 
         If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
             statusbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
-            statusbar_v.Tag = openFile_dlg.FileName
+            If Err.Number = 0 Then statusbar_v.Tag = openFile_dlg.FileName
         End If
 
         Build_Ready()

@@ -22,7 +22,10 @@ Partial Public Class frmMain
     Private Sub Create_Archive()
         ' Before this runs, tmpFolder must exist and saveFilePath must be set. Each temp file name
         ' below also becomes a part name in the package, so the names must stay distinct.
-        On Error Resume Next
+        ' A step that fails is noted at Build_Error and the build carries on, so the temp files
+        ' are still removed and the form is given back.
+        Dim buildFailed As Boolean = False
+        On Error GoTo Build_Error
         '
         'Write file.txt file to disk, add to Archive
         '
@@ -94,8 +97,12 @@ Partial Public Class frmMain
             File.Delete(dir)
         Next
         RmDir(tmpFolder)
-        MsgBox("Layout Package """ + saveFilePath + """ has been Created!", MsgBoxStyle.Information, "Completed!")
-        ' Give input back to the form once the package has been written.
+        If buildFailed Then
+            MsgBox("Layout Package """ + saveFilePath + """ could not be Created!", MsgBoxStyle.Critical, "Failed!")
+        Else
+            MsgBox("Layout Package """ + saveFilePath + """ has been Created!", MsgBoxStyle.Information, "Completed!")
+        End If
+        ' Give input back to the form once the build is over, whether or not it failed.
         pnlSelectColor.Enabled = True
         pnlSelectCol.Enabled = True
         pnlSelectPic.Enabled = True
@@ -104,6 +111,9 @@ Partial Public Class frmMain
         btnBuild.Enabled = True
         btnReset.Enabled = True
         Return
+Build_Error:
+        buildFailed = True
+        Resume Next
     End Sub
 
     ''' <summary>
@@ -217,7 +227,7 @@ Partial Public Class frmMain
     ''' <param name="filePath">The full path to the file</param>
     ''' <returns>Boolean</returns>
     ''' <remarks></remarks>
-    Private Function Write_File(ByVal strData As String, ByVal filePath As String, Optional ByVal ErrInfo As String = "") As Boolean
+    Private Function Write_File(ByVal strData As String, ByVal filePath As String, Optional ByRef ErrInfo As String = "") As Boolean
         ' Returns True only after the text has been written and the file closed.
         Write_File = False
         Try
@@ -267,6 +277,10 @@ Partial Public Class frmMain
         ZPART.GetStream().Write(bites, 0, bites.Length)
         NewArchFile.Uri = uri
         zPack.Close()
+        ' A step that failed above is passed on to the caller once the package is closed.
+        Dim addError As Exception = Err.GetException()
+        On Error GoTo 0
+        If addError IsNot Nothing Then Throw addError
         Return NewArchFile
     End Function
 #End Region

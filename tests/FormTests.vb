@@ -124,6 +124,17 @@ Public Class FormTests
             For Each name As String In {"pnlSelectColor", "pnlSelectCol", "pnlSelectPic", "pnlSignature", "btnSavePack", "btnBuild", "btnReset"}
                 Assert.True(Member(form, name).Enabled, name)
             Next
+
+            ' A Build that cannot write the package, or finds a picked image gone, is reported,
+            ' not passed off as built.
+            titles.Clear()
+            SetPath(form, Path.Combine(dir, "gone", "out.elzip"))
+            Build(form).PerformClick()
+            SetPath(form, pkg)
+            File.Delete(Path.Combine(dir, "pick_statusbar_v.png"))
+            Build(form).PerformClick()
+            Assert.Equal({"Failed!", "Failed!"}, titles)
+            Assert.True(Build(form).Enabled)
         End Using
     End Sub
 
