@@ -21,9 +21,8 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        ' DialogResult.OK has the value 1. A cancelled dialog leaves the previous image and Tag in
-        ' place.
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        ' A cancelled dialog leaves the previous image and Tag in place.
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             menubar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             ' The Tag holds the chosen path. Build_Ready treats a non-empty Tag as "picture
             ' chosen", so a file that does not load as an image leaves the Tag as it was.
@@ -41,7 +40,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             toolbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then toolbar_h.Tag = openFile_dlg.FileName
         End If
@@ -55,7 +54,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             switchbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then switchbar_h.Tag = openFile_dlg.FileName
         End If
@@ -69,7 +68,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             statusbar_h.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then statusbar_h.Tag = openFile_dlg.FileName
         End If
@@ -85,7 +84,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             menubar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then menubar_v.Tag = openFile_dlg.FileName
         End If
@@ -99,7 +98,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             toolbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then toolbar_v.Tag = openFile_dlg.FileName
         End If
@@ -113,7 +112,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             switchbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then switchbar_v.Tag = openFile_dlg.FileName
         End If
@@ -127,7 +126,7 @@ Partial Public Class frmMain
 
         On Error Resume Next
 
-        If openFile_dlg.ShowDialog() = 1 And openFile_dlg.FileName <> "" Then
+        If openFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK And openFile_dlg.FileName <> "" Then
             statusbar_v.BackgroundImage = Image.FromFile(openFile_dlg.FileName)
             If Err.Number = 0 Then statusbar_v.Tag = openFile_dlg.FileName
         End If
