@@ -27,7 +27,7 @@ Partial Public Class frmMain
         Dim buildFailed As Boolean = False
         On Error GoTo Build_Error
         '
-        'Write file.txt file to disk, add to Archive
+        'Write files.txt file to disk, add to Archive
         '
         Write_File(files_txt, tmpFolder + "\files.txt")
         AddFileToZip(tmpFolder + "\files.txt")
@@ -93,8 +93,8 @@ Partial Public Class frmMain
 
         ' Only the top-level files of tmpFolder are deleted. RmDir removes only an empty folder,
         ' so the folder has to be emptied first.
-        For Each dir As String In Directory.GetFiles(tmpFolder)
-            File.Delete(dir)
+        For Each tmpFile As String In Directory.GetFiles(tmpFolder)
+            File.Delete(tmpFile)
         Next
         RmDir(tmpFolder)
         If buildFailed Then
