@@ -52,7 +52,7 @@ Partial Class frmMain
     Friend WithEvents saveFile_dlg As System.Windows.Forms.SaveFileDialog
     Friend WithEvents color_dlg As System.Windows.Forms.ColorDialog
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtBuildPath As System.Windows.Forms.TextBox
     Friend WithEvents btnSavePack As System.Windows.Forms.Button
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents pnlSelectColor As System.Windows.Forms.Panel

@@ -58,7 +58,7 @@ Partial Class frmMain
         Me.saveFile_dlg = New System.Windows.Forms.SaveFileDialog()
         Me.color_dlg = New System.Windows.Forms.ColorDialog()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtBuildPath = New System.Windows.Forms.TextBox()
         Me.btnSavePack = New System.Windows.Forms.Button()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.pnlSelectColor = New System.Windows.Forms.Panel()
@@ -700,17 +700,17 @@ Partial Class frmMain
         Me.Label17.TabIndex = 25
         Me.Label17.Text = "Build Path:"
         '
-        'TextBox1
+        'txtBuildPath
         '
-        Me.TextBox1.BackColor = System.Drawing.Color.White
-        Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox1.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.TextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.TextBox1.Location = New System.Drawing.Point(73, 434)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(782, 20)
-        Me.TextBox1.TabIndex = 26
+        Me.txtBuildPath.BackColor = System.Drawing.Color.White
+        Me.txtBuildPath.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtBuildPath.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.txtBuildPath.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.txtBuildPath.Location = New System.Drawing.Point(73, 434)
+        Me.txtBuildPath.Name = "txtBuildPath"
+        Me.txtBuildPath.ReadOnly = True
+        Me.txtBuildPath.Size = New System.Drawing.Size(782, 20)
+        Me.txtBuildPath.TabIndex = 26
         '
         'btnSavePack
         '
@@ -1543,7 +1543,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.pnlSelectColor)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.btnSavePack)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.txtBuildPath)
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnReset)

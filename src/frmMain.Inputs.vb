@@ -156,14 +156,14 @@ Partial Public Class frmMain
         On Error Resume Next
         If saveFile_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            ' Build_Ready checks saveFilePath, not TextBox1, so both must be kept in step.
+            ' Build_Ready checks saveFilePath, not txtBuildPath, so both must be kept in step.
             saveFilePath = saveFile_dlg.FileName()
-            TextBox1.Text = saveFilePath
+            txtBuildPath.Text = saveFilePath
         End If
 
         ' If the dialog is cancelled, the earlier path remains, so btnOpen stays enabled whenever
         ' a path was chosen before.
-        If TextBox1.Text <> "" Then
+        If txtBuildPath.Text <> "" Then
             btnOpen.Enabled = True
         Else
             btnOpen.Enabled = False
@@ -233,7 +233,7 @@ Partial Public Class frmMain
         On Error Resume Next
         Reset_all()
         ' Reset_all empties saveFilePath but not this box, so the shown path is cleared here.
-        TextBox1.Text = ""
+        txtBuildPath.Text = ""
 
     End Sub
 

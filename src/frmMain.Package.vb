@@ -471,8 +471,8 @@ Build_Error:
     Private Sub btnOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         On Error Resume Next
         ' An empty path is ignored and nothing is opened.
-        If TextBox1.Text <> "" Then
-            Open_Archive(TextBox1.Text)
+        If txtBuildPath.Text <> "" Then
+            Open_Archive(txtBuildPath.Text)
         End If
 
     End Sub

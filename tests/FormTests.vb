@@ -51,7 +51,7 @@ Public Class FormTests
 
     Private Shared Sub SetPath(ByVal form As frmMain, ByVal filePath As String)
         GetType(frmMain).GetField("saveFilePath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, filePath)
-        Member(form, "TextBox1").Text = filePath
+        Member(form, "txtBuildPath").Text = filePath
     End Sub
 
     Private Shared Sub Run(ByVal form As frmMain, ByVal name As String, ByVal ParamArray args As Object())
@@ -163,7 +163,7 @@ Public Class FormTests
                 Assert.Equal("", Member(form, Colours(i, 0)).Text)
             Next
             Assert.Equal("", Member(form, "txtWrite").Text)
-            Assert.Equal("", Member(form, "TextBox1").Text)
+            Assert.Equal("", Member(form, "txtBuildPath").Text)
             Assert.Equal("", Member(form, "saveFilePath"))
             Assert.False(Build(form).Enabled)
 
@@ -186,7 +186,7 @@ Public Class FormTests
 
         Using form As New frmMain()
             form.Show()
-            Member(form, "TextBox1").Text = pkg
+            Member(form, "txtBuildPath").Text = pkg
             Run(form, "btnOpen_Click", form, EventArgs.Empty)
             For Each bar As String In Bars
                 Assert.NotNull(Member(form, bar).BackgroundImage)
@@ -223,7 +223,7 @@ Public Class FormTests
 
         Using form As New frmMain()
             form.Show()
-            Member(form, "TextBox1").Text = pkg
+            Member(form, "txtBuildPath").Text = pkg
             Run(form, "btnOpen_Click", form, EventArgs.Empty)
             Assert.NotEqual(0, Member(form, "incorrect_layout_version"))
             Assert.Contains("Incorrect Layout Version!", titles)
